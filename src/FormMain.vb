@@ -656,7 +656,9 @@ Friend Class FormMain
                 ' Restore any settings.
                 If Not My.Settings.MainFormLocation.IsEmpty Then
                     ' Point.IsEmpty is true only at (0,0). A window saved exactly there falls back
-                    ' to the saved start position.
+                    ' to the saved start position. Mono places the window by StartPosition after
+                    ' Load, so a restored location needs Manual.
+                    Me.StartPosition = FormStartPosition.Manual
                     Me.Location = My.Settings.MainFormLocation
                 Else
                     Me.StartPosition = My.Settings.MainFormStartPosition
