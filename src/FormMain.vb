@@ -1219,7 +1219,9 @@ Friend Class FormMain
                         Dim FFBatfile As String = Guid.NewGuid().ToString() + ".bat"
                         Dim FFListfile As String = Guid.NewGuid().ToString() + ".txt"
 
-                        .FileName = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName + "\" + FFBatfile
+                        ' A batch file is not a program: the command processor runs it.
+                        .FileName = "cmd.exe"
+                        .Arguments = "/c " + FFBatfile
                         ' The batch names magick.exe and the list file without a folder, so both
                         ' are found through this working directory.
                         .WorkingDirectory = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName
