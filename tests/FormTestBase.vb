@@ -10,7 +10,7 @@ Public MustInherit Class FormTestBase
 
     Private Const TrialKey As String = "Software\" & __AppDataFolder & "\" & __AppDataProductName
     Private ReadOnly _savedTrial As Object = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(TrialKey).GetValue("Trial")
-    Private ReadOnly _forms As New List(Of Form)
+    Friend ReadOnly Forms As New List(Of Form)
     Protected ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
 
     Protected Sub New()
@@ -32,7 +32,7 @@ Public MustInherit Class FormTestBase
     Friend Function ShowMainForm() As FormMain
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim form As New FormMain()
-        _forms.Add(form)
+        Forms.Add(form)
         form.Show()
         Return form
     End Function
@@ -68,7 +68,7 @@ Public MustInherit Class FormTestBase
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form In _forms
+        For Each form In Forms
             form.Close()
         Next
         If _savedTrial Is Nothing Then ForgetTrial() Else RegTrial(_savedTrial)
