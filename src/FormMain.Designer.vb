@@ -606,7 +606,7 @@ Partial Class FormMain
         'OpenFileDialogForFileList
         '
         Me.OpenFileDialogForFileList.Filter = "TIFF Files (*.TIFF, *.TIF)|*.TIFF;*TIF;*.tiff;*.tif"
-        Me.OpenFileDialogForFileList.InitialDirectory = "Environment.SpecialFolder.Desktop"
+        Me.OpenFileDialogForFileList.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         Me.OpenFileDialogForFileList.Multiselect = True
         Me.OpenFileDialogForFileList.RestoreDirectory = True
         Me.OpenFileDialogForFileList.Title = "Select Files"

@@ -617,8 +617,11 @@ Friend Class FormMain
             For Each f As String In Directory.GetFiles(pDirectory, "*.tif")
                 Dim fileInfo As New FileInfo(f)
 
-                ' Report the current progress.
-                BackgroundWorkerForAddingFiles.ReportProgress(0, fileInfo)
+                ' On Windows "*.tif" also matches ".tiff", which the loop above has already reported.
+                If LCase(fileInfo.Extension) = ".tif" Then
+                    ' Report the current progress.
+                    BackgroundWorkerForAddingFiles.ReportProgress(0, fileInfo)
+                End If
             Next
 
             ' Get any sub-directories.
@@ -1020,6 +1023,7 @@ Friend Class FormMain
 
                 ' Keep the main screen from doing anything by disabling everything.
                 ListViewMain.AllowDrop = False
+                LabelDropFiles.AllowDrop = False
                 ToolStripButtonAddFiles.Enabled = False
                 ToolStripButtonAddFolders.Enabled = False
                 ToolStripButtonConvert.Enabled = False
@@ -1040,6 +1044,7 @@ Friend Class FormMain
                 ToolStripButtonAddFiles.Enabled = True
                 ToolStripButtonAddFolders.Enabled = True
                 ListViewMain.AllowDrop = True
+                LabelDropFiles.AllowDrop = True
                 ToolStripButtonConvert.Enabled = True
                 ToolStripButtonMoveUp.Enabled = True
                 ToolStripButtonMoveDown.Enabled = True
