@@ -553,10 +553,7 @@ Friend Class FormMain
             ' Icons are cached by extension, so ExtractAssociatedIcon runs once per extension
             ' instead of once per file.
             If Not ImageListForFileList.Images.ContainsKey(fileInfo.Extension) Then
-                ' WinLogo is only a starting value and is replaced on the next line.
-                Dim ic As System.Drawing.Icon = SystemIcons.WinLogo
-                ic = System.Drawing.Icon.ExtractAssociatedIcon(fileInfo.FullName)
-                ImageListForFileList.Images.Add(fileInfo.Extension, ic)
+                ImageListForFileList.Images.Add(fileInfo.Extension, System.Drawing.Icon.ExtractAssociatedIcon(fileInfo.FullName))
             End If
 
             lvItemImages = New ListViewItem(fileInfo.Name)
