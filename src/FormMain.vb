@@ -411,42 +411,38 @@ Friend Class FormMain
         Try
             ' Copies the control values into My.Settings and saves them. Conversion reads only
             ' My.Settings, so this must run before new values take effect.
-            Dim MySettingsClass As My.MySettings = My.Settings
-            MySettingsClass.S_OutputFolder = Trim(TextBoxOutputFolder.Text)
-            MySettingsClass.S_SaveAsSource = CheckBoxSameAsSource.Checked = True
-            MySettingsClass.S_ViewAfterConversion = CheckBoxViewAfterConversion.Checked = True
+            My.Settings.S_OutputFolder = Trim(TextBoxOutputFolder.Text)
+            My.Settings.S_SaveAsSource = CheckBoxSameAsSource.Checked = True
+            My.Settings.S_ViewAfterConversion = CheckBoxViewAfterConversion.Checked = True
 
             ' Any state other than modes 1 and 2, including no button checked, is saved as 3.
             If RadioButtonOutputMode1.Checked = True Then
-                MySettingsClass.S_OutputMode = 1
+                My.Settings.S_OutputMode = 1
             ElseIf RadioButtonOutputMode2.Checked = True Then
-                MySettingsClass.S_OutputMode = 2
+                My.Settings.S_OutputMode = 2
             Else
-                MySettingsClass.S_OutputMode = 3
+                My.Settings.S_OutputMode = 3
             End If
 
-            MySettingsClass.S_OutputPDFName = Trim(TextBoxOutputPDFName.Text)
+            My.Settings.S_OutputPDFName = Trim(TextBoxOutputPDFName.Text)
 
             ' With no compression button checked, no branch runs and the stored value is kept.
             If RadioButtonCompression1.Checked = True Then
-                MySettingsClass.S_Compression = 1
+                My.Settings.S_Compression = 1
             ElseIf RadioButtonCompression2.Checked = True Then
-                MySettingsClass.S_Compression = 2
+                My.Settings.S_Compression = 2
             ElseIf RadioButtonCompression3.Checked = True Then
-                MySettingsClass.S_Compression = 3
+                My.Settings.S_Compression = 3
             ElseIf RadioButtonCompression4.Checked = True Then
-                MySettingsClass.S_Compression = 4
+                My.Settings.S_Compression = 4
             ElseIf RadioButtonCompression5.Checked = True Then
-                MySettingsClass.S_Compression = 5
+                My.Settings.S_Compression = 5
             ElseIf RadioButtonCompression6.Checked = True Then
-                MySettingsClass.S_Compression = 6
+                My.Settings.S_Compression = 6
             End If
 
             ' Save the program options.
-            MySettingsClass.Save()
-
-            ' Release the reference to the settings.
-            MySettingsClass = Nothing
+            My.Settings.Save()
 
         Catch ex As System.Exception
         End Try
@@ -455,8 +451,6 @@ Friend Class FormMain
     Private Sub LoadSettings()
         ' OVERVIEW: Procedure loads application settings from the user settings.
         Try
-            Dim MySettingsClass As My.MySettings = My.Settings
-
             ' The stored value "Output" is replaced with __DefaultOutputFolder and saved, so the
             ' swap happens only once. RestoreDefaults runs this again after Reset.
             If My.Settings.S_OutputFolder = "Output" Then
@@ -465,42 +459,41 @@ Friend Class FormMain
             End If
 
             ' Output folder.
-            TextBoxOutputFolder.Text = MySettingsClass.S_OutputFolder
+            TextBoxOutputFolder.Text = My.Settings.S_OutputFolder
             ' Same as source.
-            CheckBoxSameAsSource.Checked = MySettingsClass.S_SaveAsSource
+            CheckBoxSameAsSource.Checked = My.Settings.S_SaveAsSource
             ' View after conversion.
-            CheckBoxViewAfterConversion.Checked = MySettingsClass.S_ViewAfterConversion
+            CheckBoxViewAfterConversion.Checked = My.Settings.S_ViewAfterConversion
 
             ' Mode is applied after the same-as-source box. Checking mode 2 fires its handler,
             ' which unchecks and disables that box, so mode 2 wins. A stored value outside 1–3
             ' checks no mode button.
-            If MySettingsClass.S_OutputMode = 1 Then
+            If My.Settings.S_OutputMode = 1 Then
                 RadioButtonOutputMode1.Checked = True
-            ElseIf MySettingsClass.S_OutputMode = 2 Then
+            ElseIf My.Settings.S_OutputMode = 2 Then
                 RadioButtonOutputMode2.Checked = True
-            ElseIf MySettingsClass.S_OutputMode = 3 Then
+            ElseIf My.Settings.S_OutputMode = 3 Then
                 RadioButtonOutputMode3.Checked = True
             End If
 
-            TextBoxOutputPDFName.Text = MySettingsClass.S_OutputPDFName
+            TextBoxOutputPDFName.Text = My.Settings.S_OutputPDFName
 
             ' A stored value outside 1–6 checks no compression button. SaveSettings then leaves
             ' S_Compression as it was.
-            If MySettingsClass.S_Compression = 1 Then
+            If My.Settings.S_Compression = 1 Then
                 RadioButtonCompression1.Checked = True
-            ElseIf MySettingsClass.S_Compression = 2 Then
+            ElseIf My.Settings.S_Compression = 2 Then
                 RadioButtonCompression2.Checked = True
-            ElseIf MySettingsClass.S_Compression = 3 Then
+            ElseIf My.Settings.S_Compression = 3 Then
                 RadioButtonCompression3.Checked = True
-            ElseIf MySettingsClass.S_Compression = 4 Then
+            ElseIf My.Settings.S_Compression = 4 Then
                 RadioButtonCompression4.Checked = True
-            ElseIf MySettingsClass.S_Compression = 5 Then
+            ElseIf My.Settings.S_Compression = 5 Then
                 RadioButtonCompression5.Checked = True
-            ElseIf MySettingsClass.S_Compression = 6 Then
+            ElseIf My.Settings.S_Compression = 6 Then
                 RadioButtonCompression6.Checked = True
             End If
 
-            MySettingsClass = Nothing
             ' AppExit writes settings back only after this point. A load that fails earlier cannot
             ' overwrite stored settings with the designer defaults.
             __SettingsLoaded = True
