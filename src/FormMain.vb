@@ -1137,15 +1137,15 @@ Friend Class FormMain
             Dim FileOutputPDFName As String
 
             ' This stores the command line given to ImageMagick.
-            Dim FFStartCommand As String = String.Empty
+            Dim MagickCommand As String = String.Empty
 
             ' Store caller file list.
             Dim FileArray() As String = DirectCast(e.Argument, String()) ' Get the passed data from background worker.
 
             ' Start settings of the ImageMagick process.
-            Dim FFStartInfo As New ProcessStartInfo()
+            Dim MagickStartInfo As New ProcessStartInfo()
 
-            With FFStartInfo
+            With MagickStartInfo
                 ' Shell execute must be off for CreateNoWindow to apply. This keeps a console
                 ' window from appearing for each ImageMagick or batch run.
                 .UseShellExecute = False
@@ -1181,27 +1181,27 @@ Friend Class FormMain
                                 ' Compression type.
                                 Select Case My.Settings.S_Compression
                                     Case 1 ' None.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                     Case 2 ' ZIP.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -compress zip -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -compress zip -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                     Case 3 ' LZW.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -compress lzw -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -compress lzw -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                     Case 4 ' FAX.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -compress fax -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -compress fax -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                     Case 5 ' Group4.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -compress group4 -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -compress group4 -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                     Case 6 ' RLE.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -compress rle -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -compress rle -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                 End Select
 
                                 ' Run the command if it is set.
-                                If FFStartCommand <> String.Empty Then
-                                    ' FFStartCommand starts empty. A compression setting outside
+                                If MagickCommand <> String.Empty Then
+                                    ' MagickCommand starts empty. A compression setting outside
                                     ' 1–6 leaves it empty, and then no process runs.
-                                    .Arguments = FFStartCommand
+                                    .Arguments = MagickCommand
                                     ' Each file finishes before the next starts, so the reported
                                     ' count matches the file being converted.
-                                    Process.Start(FFStartInfo).WaitForExit()
+                                    Process.Start(MagickStartInfo).WaitForExit()
                                 End If
                             End If
                         Next
@@ -1211,12 +1211,12 @@ Friend Class FormMain
 
                         ' GUID names keep the temporary files of separate runs apart. Both files
                         ' are deleted once the batch has exited.
-                        Dim FFBatfile As String = Guid.NewGuid().ToString() + ".bat"
-                        Dim FFListfile As String = Guid.NewGuid().ToString() + ".txt"
+                        Dim BatchFile As String = Guid.NewGuid().ToString() + ".bat"
+                        Dim ListFile As String = Guid.NewGuid().ToString() + ".txt"
 
                         ' A batch file is not a program: the command processor runs it.
                         .FileName = "cmd.exe"
-                        .Arguments = "/c " + FFBatfile
+                        .Arguments = "/c " + BatchFile
                         ' The batch names magick.exe and the list file without a folder, so both
                         ' are found through this working directory.
                         .WorkingDirectory = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName
@@ -1228,7 +1228,7 @@ Friend Class FormMain
                         FileOutputFolder = My.Settings.S_OutputFolder
 
                         ' Open the StreamWriter file for writing.
-                        Dim swffl As New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName + "\" + FFListfile)
+                        Dim swListFile As New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName + "\" + ListFile)
 
                         ' Take each files from array, and add one per line to be converted.
                         For Each Filepath As String In FileArray
@@ -1237,46 +1237,46 @@ Friend Class FormMain
                                 ' Each path is quoted so a name with spaces stays one entry. Paths
                                 ' no longer on disk are left out, not passed to ImageMagick. Line
                                 ' order is list order, which becomes page order in the merged PDF.
-                                swffl.WriteLine("""" + Filepath + """")
+                                swListFile.WriteLine("""" + Filepath + """")
                             End If
                         Next
 
                         ' Close the StreamWriter file after writing.
-                        swffl.Close()
+                        swListFile.Close()
 
-                        Dim swffbatf = New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName + "\" + FFBatfile)
+                        Dim swBatchFile = New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName + "\" + BatchFile)
 
                         Select Case My.Settings.S_Compression
                             Case 1 ' None.
                                 ' "@" makes ImageMagick read the input names from the list file,
                                 ' one quoted path per line. The list file is named without a
                                 ' folder and resolves only through the WorkingDirectory set above.
-                                FFStartCommand = "magick.exe @" + FFListfile + " -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                MagickCommand = "magick.exe @" + ListFile + " -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                             Case 2 ' ZIP.
-                                FFStartCommand = "magick.exe @" + FFListfile + " -compress zip -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                MagickCommand = "magick.exe @" + ListFile + " -compress zip -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                             Case 3 ' LZW.
-                                FFStartCommand = "magick.exe @" + FFListfile + " -compress lzw -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                MagickCommand = "magick.exe @" + ListFile + " -compress lzw -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                             Case 4 ' FAX.
-                                FFStartCommand = "magick.exe @" + FFListfile + " -compress fax -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                MagickCommand = "magick.exe @" + ListFile + " -compress fax -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                             Case 5 ' Group4.
-                                FFStartCommand = "magick.exe @" + FFListfile + " -compress group4 -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                MagickCommand = "magick.exe @" + ListFile + " -compress group4 -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                             Case 6 ' RLE.
-                                FFStartCommand = "magick.exe @" + FFListfile + " -compress rle -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                MagickCommand = "magick.exe @" + ListFile + " -compress rle -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                         End Select
 
                         ' Write script to convert tiff to pdf. Percent signs are doubled so the batch file keeps them literally.
-                        swffbatf.WriteLine(FFStartCommand.Replace("%", "%%"))
+                        swBatchFile.WriteLine(MagickCommand.Replace("%", "%%"))
 
                         ' Close the StreamWriter file after writing.
-                        swffbatf.Close()
+                        swBatchFile.Close()
 
                         ' Blocks the worker until the batch and ImageMagick finish. The temporary
                         ' files are deleted only after this, while nothing is still reading them.
-                        Process.Start(FFStartInfo).WaitForExit()
+                        Process.Start(MagickStartInfo).WaitForExit()
 
                         ' Delete temporary files.
-                        File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName + "\" + FFListfile)
-                        File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName + "\" + FFBatfile)
+                        File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName + "\" + ListFile)
+                        File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName + "\" + BatchFile)
                     Case 3
                         ' Path to the ImageMagick executable.
                         .FileName = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\" + __AppDataFolder + "\" + __AppDataProductName + "\magick.exe"
@@ -1312,23 +1312,23 @@ Friend Class FormMain
                                 ' Compression type.
                                 Select Case My.Settings.S_Compression
                                     Case 1 ' None.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                     Case 2 ' ZIP.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -compress zip -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -compress zip -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                     Case 3 ' LZW.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -compress lzw -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -compress lzw -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                     Case 4 ' FAX.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -compress fax -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -compress fax -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                     Case 5 ' Group4.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -compress group4 -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -compress group4 -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                     Case 6 ' RLE.
-                                        FFStartCommand = """" + FileArray(i - 1) + """ -compress rle -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
+                                        MagickCommand = """" + FileArray(i - 1) + """ -compress rle -density 72 """ + FileOutputFolder + "\" + FileOutputPDFName + """"
                                 End Select
 
                                 ' Run the command if it is set.
-                                If FFStartCommand <> String.Empty Then
-                                    .Arguments = FFStartCommand
-                                    Process.Start(FFStartInfo).WaitForExit()
+                                If MagickCommand <> String.Empty Then
+                                    .Arguments = MagickCommand
+                                    Process.Start(MagickStartInfo).WaitForExit()
                                 End If
                             End If
                         Next
